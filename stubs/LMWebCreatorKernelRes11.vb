@@ -53,10 +53,6 @@ Namespace LMWebCreatorKernelRes11
         Public Overridable Sub GetEventsDescription(ByRef EventsName() As String)
             EventsName = New String() {}
         End Sub
-
-        Public Overrides Function ToString() As String
-            Return m_branch.BranchName
-        End Function
     End Class
 
     Public Class CLinkCollection

@@ -90,7 +90,7 @@ Public Class TabTxtTests
                 timer.Stop()
                 Dim dialog As Form = Application.OpenForms.Cast(Of Form)().Last()
                 Dim redBox As TextBox = dialog.Controls.OfType(Of TextBox)().ElementAt(3)
-                ' The dialog reads a box that is typed in: a key press comes before the text.
+                ' Mono's colour dialog: the fourth box is red, and it reads a box only after a key press.
                 GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
                     Invoke(redBox, {New KeyPressEventArgs("0"c)})
                 redBox.Text = red.ToString()

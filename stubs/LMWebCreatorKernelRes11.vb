@@ -268,8 +268,9 @@ Namespace LMWebCreatorKernelRes11
     End Class
 
     ''' <summary>
-    ''' Combo of the site palette's colour names. Choosing an entry sets Couleur and raises
-    ''' SettingChanged; setting Couleur from code selects it without raising it.
+    ''' Combo of the site palette's colour names, here always GlobalColor1 to GlobalColor8. Choosing
+    ''' an entry sets Couleur and raises SettingChanged; setting Couleur from code selects it
+    ''' without raising it. Init fits the combo to the control.
     ''' </summary>
     Public Class UCLibColorCombo
         Inherits UserControl

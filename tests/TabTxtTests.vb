@@ -82,8 +82,13 @@ Public Class TabTxtTests
         Next
     End Sub
 
-    ''' <summary>Clicks the text colour button and answers the colour dialog: red, then a button.</summary>
-    Private Sub ChooseTextColour(ByVal tab As TabTxt, ByVal red As Integer, ByVal answer As String)
+    ''' <summary>
+    ''' Opens the tab on Text1 coloured 10, 20, 30, clicks the text colour button, types red 200 in
+    ''' the colour dialog and answers with a button. Gives Text1's colour afterwards.
+    ''' </summary>
+    Private Function TextColourAfterDialog(ByVal answer As String) As Integer()
+        txt.SetHyperColor(10, 20, 30)
+        Dim tab As TabTxt = OpenTab("en-US")
         Dim timer As New Windows.Forms.Timer With {.Interval = 100}
         AddHandler timer.Tick,
             Sub()
@@ -93,34 +98,27 @@ Public Class TabTxtTests
                 ' Mono's colour dialog: the fourth box is red, and it reads a box only after a key press.
                 GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
                     Invoke(redBox, {New KeyPressEventArgs("0"c)})
-                redBox.Text = red.ToString()
+                redBox.Text = "200"
                 dialog.Controls.OfType(Of Button)().Single(Function(b) b.Text = answer).PerformClick()
             End Sub
         timer.Start()
         Find(Of Button)(tab, "ButChooseTextColor").PerformClick()
         timer.Dispose()
-    End Sub
+        Dim red, green, blue As Integer
+        txt.GetHyperColor(red, green, blue)
+        Return {red, green, blue}
+    End Function
 
     <Fact>
     Public Sub TheTextColourButtonWritesTheChosenColour()
-        txt.SetHyperColor(10, 20, 30)
-        Dim tab As TabTxt = OpenTab("en-US")
-        ChooseTextColour(tab, 200, "OK")
-        Dim red, green, blue As Integer
-        txt.GetHyperColor(red, green, blue)
-        Assert.Equal({200, 20, 30}, {red, green, blue})
+        Assert.Equal({200, 20, 30}, TextColourAfterDialog("OK"))
         Assert.Equal({"Text1"}, kernel.UndoList)
         Assert.Equal({"Text1"}, kernel.Reflected)
     End Sub
 
     <Fact>
     Public Sub CancellingTheColourDialogChangesNothing()
-        txt.SetHyperColor(10, 20, 30)
-        Dim tab As TabTxt = OpenTab("en-US")
-        ChooseTextColour(tab, 200, "Cancel")
-        Dim red, green, blue As Integer
-        txt.GetHyperColor(red, green, blue)
-        Assert.Equal({10, 20, 30}, {red, green, blue})
+        Assert.Equal({10, 20, 30}, TextColourAfterDialog("Cancel"))
         Assert.Empty(kernel.UndoList)
         Assert.Empty(kernel.Reflected)
     End Sub

@@ -14,6 +14,7 @@ Public Class NETComClass
     Public Function SetObject(ByRef obj As Object) As Boolean
 
         MyBase.SetObjectBase(obj)
+        Return True
 
     End Function
 

@@ -82,6 +82,7 @@ Public Class TabTxt
             ' The undo entry is pushed before the property is written.
             m_kernel.PushUndoModifyObject(m_txt, 0)
             m_txt.marquee = CheckMarquee.Checked
+            m_kernel.ReflectPropertyChange(m_txt.ObjectName)
         End If
     End Sub
 

@@ -11,7 +11,7 @@ Public Class PropertyGridTests
 
     Private Function ShowObject() As NETComClass
         Dim properties As New NETComClass
-        properties.SetObject(txt)
+        Assert.True(properties.SetObject(txt))
         properties.Init(kernel, grid)
         window.Controls.Add(grid)
         grid.SelectedObject = properties

@@ -66,19 +66,19 @@ Public Class TabTxtTests
     End Sub
 
     <Fact>
-    Public Sub EachCheckBoxPushesUndoAndWritesItsFlagAndTheFontOnesReflect()
+    Public Sub EachCheckBoxPushesUndoWritesItsFlagAndReflects()
         Dim tab As TabTxt = OpenTab("en-US")
-        Dim boxes = {("CheckMarquee", New Func(Of Boolean)(Function() txt.marquee), False),
-                     ("CheckBold", New Func(Of Boolean)(Function() txt.hyperbold), True),
-                     ("CheckItalic", New Func(Of Boolean)(Function() txt.hyperitalic), True),
-                     ("CheckUnderline", New Func(Of Boolean)(Function() txt.hyperunderline), True)}
+        Dim boxes = {("CheckMarquee", New Func(Of Boolean)(Function() txt.marquee)),
+                     ("CheckBold", New Func(Of Boolean)(Function() txt.hyperbold)),
+                     ("CheckItalic", New Func(Of Boolean)(Function() txt.hyperitalic)),
+                     ("CheckUnderline", New Func(Of Boolean)(Function() txt.hyperunderline))}
         For Each box In boxes
             Dim undos As Integer = kernel.UndoList.Count, reflected As Integer = kernel.Reflected.Count
             Find(Of CheckBox)(tab, box.Item1).Checked = True
             Assert.True(box.Item2(), box.Item1)
             Assert.Equal(undos + 1, kernel.UndoList.Count)
             Assert.Equal("Text1", kernel.UndoList.Last())
-            Assert.Equal(If(box.Item3, reflected + 1, reflected), kernel.Reflected.Count)
+            Assert.Equal(reflected + 1, kernel.Reflected.Count)
         Next
     End Sub
 

@@ -125,7 +125,7 @@ Public Class TabTxt
         End If
     End Sub
 
-    Private Sub UcLibBodyGradientColor1_SettingChanged() Handles UcLibBackgroundColor.SettingChanged
+    Private Sub UcLibBackgroundColor_SettingChanged() Handles UcLibBackgroundColor.SettingChanged
 
         If m_blnInitDone Then
             m_kernel.PushUndoModifyObject(m_txt, 0)

@@ -63,9 +63,9 @@ Public Class CLinkTxt
 
     End Sub
 
-    Public Overrides Sub GetEventsDescription(ByRef EventsName() As String)
+    Public Overrides Sub GetEventsDescription(ByRef EventsDescription() As String)
 
-        Me.Objet().GetLinkEventsDescription(EventsName)
+        Me.Objet().GetLinkEventsDescription(EventsDescription)
 
     End Sub
 

@@ -50,8 +50,8 @@ Namespace LMWebCreatorKernelRes11
             EventsName = New String() {}
         End Sub
 
-        Public Overridable Sub GetEventsDescription(ByRef EventsName() As String)
-            EventsName = New String() {}
+        Public Overridable Sub GetEventsDescription(ByRef EventsDescription() As String)
+            EventsDescription = New String() {}
         End Sub
     End Class
 
